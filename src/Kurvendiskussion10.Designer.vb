@@ -47,7 +47,7 @@ Partial Class Kurvendiskussion10
         Me.Eintrag2.ScrollBars = System.Windows.Forms.RichTextBoxScrollBars.None
         Me.Eintrag2.Size = New System.Drawing.Size(24, 20)
         Me.Eintrag2.TabIndex = 5316
-        Me.Eintrag2.Text = " "
+        Me.Eintrag2.Text = ""
         Me.Eintrag2.Visible = False
         Me.Eintrag2.WordWrap = False
         '

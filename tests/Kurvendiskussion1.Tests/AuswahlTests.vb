@@ -18,25 +18,23 @@ Public Class AuswahlTests
         Assert.True(gezeigt)
     End Sub
 
+    ' Ein Klick zeigt die Seite und versteckt die Auswahl; "zurück" zeigt die Auswahl wieder und schließt die Seite.
+    Private Sub PruefeSeite(auswahl As Form, eintrag As Label, seite As Func(Of Form), zurueck As Func(Of Label))
+        Klick(eintrag)
+        Dim offen = seite()
+        Assert.True(offen.Visible)
+        Assert.False(auswahl.Visible)
+        Klick(zurueck())
+        Assert.True(auswahl.Visible)
+        Assert.True(offen.IsDisposed)
+    End Sub
+
     <Fact>
     Sub Seiten_OeffnenAusDerAuswahlUndZurueck()
         Dim auswahl = Forms.Kurvendiskussion
         auswahl.Show()
-        Klick(auswahl.Seite10)
-        Dim seite10 As Form = Forms.Kurvendiskussion10
-        Assert.True(seite10.Visible)
-        Assert.False(auswahl.Visible)
-        Klick(Forms.Kurvendiskussion10.Label4)
-        Assert.True(auswahl.Visible)
-        Assert.True(seite10.IsDisposed)
-
-        Klick(auswahl.Seite16)
-        Dim seite16 As Form = Forms.Kurvendiskussion16
-        Assert.True(seite16.Visible)
-        Assert.False(auswahl.Visible)
-        Klick(Forms.Kurvendiskussion16.Label4)
-        Assert.True(auswahl.Visible)
-        Assert.True(seite16.IsDisposed)
+        PruefeSeite(auswahl, auswahl.Seite10, Function() Forms.Kurvendiskussion10, Function() Forms.Kurvendiskussion10.Label4)
+        PruefeSeite(auswahl, auswahl.Seite16, Function() Forms.Kurvendiskussion16, Function() Forms.Kurvendiskussion16.Label4)
         auswahl.Close()
     End Sub
 End Class

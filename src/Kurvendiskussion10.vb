@@ -53,9 +53,9 @@ Public Class Kurvendiskussion10
         p = Process.Start("calc.exe")
         ' MainWindowHandle is only usable once the new process has created its window.
         p.WaitForInputIdle()
-        ' HWND_TOPMOST (-1) keeps the calculator above this form; flags 3 are SWP_NOSIZE Or
-        ' SWP_NOMOVE, so the zero position and size are ignored.
-        SetWindowPos(p.MainWindowHandle, New IntPtr(-1), 0, 0, 0, 0, 3UI)
+        ' HWND_TOPMOST (-1) keeps the calculator above this form; SWP_NOMOVE and SWP_NOSIZE make
+        ' the zero position and size be ignored.
+        SetWindowPos(p.MainWindowHandle, New IntPtr(-1), 0, 0, 0, 0, SWP_NOMOVE Or SWP_NOSIZE)
     End Sub
     Private Sub Eintrag2_Keypress(sender As Object, e As KeyPressEventArgs) Handles Eintrag2.KeyPress
         ' Only Enter (13) checks the answer. The text must be exactly "40", so a space before or

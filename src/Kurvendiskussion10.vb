@@ -1,5 +1,4 @@
 Imports System.Drawing
-Imports System.Drawing.Rectangle
 Public Class Kurvendiskussion10
     Private p As Process
     Public Const SWP_NOSIZE As Integer = &H1
@@ -26,7 +25,7 @@ Public Class Kurvendiskussion10
         Loesung1.Visible = True
         Loesung1.Focus()
         Bild1.Visible = True
-        Bild1.Image = My.Resources.Resources.Aufgabe103
+        Bild1.Image = My.Resources.Aufgabe103
         Bild1.BringToFront()
     End Sub
 
@@ -78,16 +77,16 @@ Public Class Kurvendiskussion10
             ' right and filled-in answers.
             If Not Eintrag2.Text = "" Then
                 Bild1.Visible = True
-                Bild1.Image = My.Resources.Resources.Aufgabe104
+                Bild1.Image = My.Resources.Aufgabe104
                 Bild1.BringToFront()
             End If
         End If
     End Sub
     Private Sub Loesung1_Click(sender As Object, e As EventArgs) Handles Loesung1.Click
-        System.Diagnostics.Process.Start("https://www.uebungsserver.example/Kurven/Kurven_Aufgabe103.pdf")
+        Process.Start("https://www.uebungsserver.example/Kurven/Kurven_Aufgabe103.pdf")
     End Sub
     Private Sub Loesung2_Click(sender As Object, e As EventArgs) Handles Loesung2.Click
-        System.Diagnostics.Process.Start("https://www.uebungsserver.example/Kurven/Kurven_Aufgabe104.pdf")
+        Process.Start("https://www.uebungsserver.example/Kurven/Kurven_Aufgabe104.pdf")
     End Sub
     Private Sub Bild1_MouseClick(sender As Object, e As MouseEventArgs) Handles Bild1.MouseClick
         ' A right click hides the hint; a left drag moves it.

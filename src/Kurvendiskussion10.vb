@@ -6,7 +6,7 @@ Public Class Kurvendiskussion10
     Private Declare Function SetWindowPos Lib "user32.dll" (ByVal hWnd As IntPtr,
         ByVal hWndInsertAfter As IntPtr, ByVal X As Int32, ByVal Y As Int32,
         ByVal cx As Int32, ByVal cy As Int32, ByVal uFlags As UInteger) As Boolean
-    Dim a, x, y As Integer
+    Dim loesungEingetragen, x, y As Integer
     Private newpoint As New Point
 
     Private Sub Aufgabe1_Click(sender As Object, e As EventArgs) Handles Aufgabe1.Click
@@ -21,7 +21,7 @@ Public Class Kurvendiskussion10
             "a) Bei welcher Menge liegt sein Betriebsminimum?" & vbLf &
             "Bei          ME." & vbLf &
             "b) Wie hoch ist sein maximaler Gewinn?"
-        a = 0
+        loesungEingetragen = 0
         Loesung1.Visible = True
         Loesung1.Focus()
         Bild1.Visible = True
@@ -41,7 +41,7 @@ Public Class Kurvendiskussion10
             "Gewinn? Bei        ME."
         Eintrag2.Visible = True
         Eintrag2.Focus()
-        a = 0
+        loesungEingetragen = 0
         Bild1.Visible = False
     End Sub
     Private Sub Label4_Click(sender As Object, e As EventArgs) Handles Label4.Click
@@ -71,7 +71,7 @@ Public Class Kurvendiskussion10
                 Eintrag2.ReadOnly = True
                 Loesung2.Visible = True
                 Loesung2.Focus()
-                a = 1
+                loesungEingetragen = 1
             End If
             ' Text is empty here only when nothing was entered, so the hint appears after both
             ' right and filled-in answers.

@@ -13,7 +13,7 @@ Public Class Kurvendiskussion16
     End Function
 
 
-    Dim a As Integer
+    Dim loesungEingetragen As Integer
     Dim x As Integer
     Dim y As Integer
     Dim newpoint As New Point
@@ -25,7 +25,7 @@ Public Class Kurvendiskussion16
         "                x - 1"
         Loesung1.Visible = True
         Loesung1.Focus()
-        a = 0
+        loesungEingetragen = 0
         Bild1.Visible = True
         Bild1.Image = My.Resources.Aufgabe170
         Bild1.BringToFront()
@@ -40,7 +40,7 @@ Public Class Kurvendiskussion16
 
         Eintrag1.Visible = True
         Eintrag1.Focus()
-        a = 0
+        loesungEingetragen = 0
         Bild1.Visible = False
     End Sub
     Private Sub Label4_Click(sender As Object, e As EventArgs) Handles Label4.Click 'zurück zur Aufgabenauswahl
@@ -75,7 +75,7 @@ Public Class Kurvendiskussion16
                 Eintrag1.ReadOnly = True
                 Loesung2.Visible = True
                 Loesung2.Focus()
-                a = 1 'Wert merken
+                loesungEingetragen = 1 'Wert merken
             End If
             ' After a wrong answer the correct value is already filled in here, so the hint
             ' picture shows for every non-empty entry. An empty entry skips it.
